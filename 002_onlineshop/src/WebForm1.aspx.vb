@@ -1,0 +1,30 @@
+Public Class WebForm1
+    Inherits System.Web.UI.Page
+
+#Region " Web Form Designer Generated Code "
+
+    'This call is required by the Web Form Designer.
+    Private Sub InitializeComponent()
+
+    End Sub
+    Private Sub Page_Init(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Init
+        'CODEGEN: This method call is required by the Web Form Designer
+        'Do not modify it using the code editor.
+        InitializeComponent()
+    End Sub
+
+#End Region
+
+    Private Sub Page_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        'Put user code to initialize the page here
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' VB converts True to -1, so each subtraction adds the price of a selected item. An empty
+        ' or non-numeric quantity makes CDbl throw.
+        Label1.Text = CStr((-RadioButtonList1.Items(0).Selected * a - RadioButtonList1.Items(1).Selected * b - RadioButtonList1.Items(2).Selected * c - CheckBox1.Checked * taviranyito - CheckBox2.Checked * vekker - CheckBox3.Checked * felirat) * CDbl(TextBox1.Text))
+        ' This runs only after the total was computed, so Label2 stays hidden when the quantity
+        ' fails to parse.
+        Label2.Visible = True
+    End Sub
+End Class
