@@ -14,6 +14,13 @@ Partial Public Class [Global]
 
     End Sub
 
+    'Required by the Component Designer
+    Private components As System.ComponentModel.IContainer
+
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+        components = New System.ComponentModel.Container()
+    End Sub
+
 #End Region
 
     ''' <summary>

@@ -1,6 +1,10 @@
 Public Class WebForm1
     Inherits System.Web.UI.Page
 
+    ' Prices in forints: the three models of RadioButtonList1, then the extras of CheckBox1-CheckBox3.
+    Private Const a As Integer = 30000, b As Integer = 45000, c As Integer = 60000
+    Private Const taviranyito As Integer = 3000, vekker As Integer = 2000, felirat As Integer = 1000
+
 #Region " Web Form Designer Generated Code "
 
     'This call is required by the Web Form Designer.

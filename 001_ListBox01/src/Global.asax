@@ -1,0 +1,1 @@
+<%@ Application Inherits="ListBox_01.Global" %>

@@ -1,0 +1,1 @@
+<%@ Application Inherits="online_shop.Global" %>

@@ -1,0 +1,19 @@
+<Collection("apps")>
+Public Class OnlineShopTests
+
+    <Fact>
+    Public Sub OrderTotalAddsModelAndExtrasTimesQuantity()
+        Dim page As New WebPage(Apps.ShopUrl)
+        page.Post("RadioButtonList1", "B modell (45000 Ft)", "CheckBox1", "on", "CheckBox3", "on", "TextBox1", "2", "Button1", "Számol")
+        Assert.Equal("98000", page.Text("Label1"))
+        Assert.Equal("Ft", page.Text("Label2"))
+    End Sub
+
+    <Fact>
+    Public Sub EmptyQuantityGivesTheErrorPage()
+        Dim page As New WebPage(Apps.ShopUrl)
+        page.Post("RadioButtonList1", "A modell (30000 Ft)", "TextBox1", "", "Button1", "Számol")
+        Assert.Equal(Net.HttpStatusCode.InternalServerError, page.Status)
+        Assert.Null(page.Text("Label2"))
+    End Sub
+End Class
