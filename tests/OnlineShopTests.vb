@@ -10,10 +10,12 @@ Public Class OnlineShopTests
     End Sub
 
     <Fact>
-    Public Sub EmptyQuantityGivesTheErrorPage()
+    Public Sub EmptyQuantityAfterATotalShowsAMessageInPlaceOfTheTotal()
         Dim page As New WebPage(Apps.ShopUrl)
-        page.Post("RadioButtonList1", "A modell (30000 Ft)", "TextBox1", "", "Button1", "Számol")
-        Assert.Equal(Net.HttpStatusCode.InternalServerError, page.Status)
+        page.Post("RadioButtonList1", "A modell (30000 Ft)", "TextBox1", "1", "Button1", "Számol")
+        page.Post("TextBox1", "", "Button1", "Számol")
+        Assert.Equal(Net.HttpStatusCode.OK, page.Status)
+        Assert.Equal("Hibás darabszám", page.Text("Label1"))
         Assert.Null(page.Text("Label2"))
     End Sub
 End Class

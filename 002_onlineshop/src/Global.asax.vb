@@ -44,7 +44,7 @@ Partial Public Class [Global]
     End Sub
 
     ''' <summary>
-    ''' This is left empty, so unhandled errors, such as a non-numeric quantity, go to ASP.NET's
+    ''' This is left empty, so unhandled errors go to ASP.NET's
     ''' default error handling.
     ''' </summary>
     Sub Application_Error(ByVal sender As Object, ByVal e As EventArgs)

@@ -25,10 +25,13 @@ Public Class WebForm1
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' VB converts True to -1, so each subtraction adds the price of a selected item. An empty
-        ' or non-numeric quantity makes CDbl throw.
+        ' or non-numeric quantity, which CDbl can't convert, gets a message in place of the total.
+        If Not IsNumeric(TextBox1.Text) Then
+            Label1.Text = "Hibás darabszám"
+            Label2.Visible = False
+            Exit Sub
+        End If
         Label1.Text = CStr((-RadioButtonList1.Items(0).Selected * a - RadioButtonList1.Items(1).Selected * b - RadioButtonList1.Items(2).Selected * c - CheckBox1.Checked * taviranyito - CheckBox2.Checked * vekker - CheckBox3.Checked * felirat) * CDbl(TextBox1.Text))
-        ' This runs only after the total was computed, so Label2 stays hidden when the quantity
-        ' fails to parse.
         Label2.Visible = True
     End Sub
 End Class
