@@ -4,7 +4,7 @@ Imports System.Web.SessionState
 Partial Public Class [Global]
     Inherits System.Web.HttpApplication
 
-#Region " Concerning Component Designer "
+#Region " Component Designer Generated Code "
 
     Public Sub New()
         MyBase.New()
@@ -44,8 +44,7 @@ Partial Public Class [Global]
     End Sub
 
     ''' <summary>
-    ''' This is left empty, so unhandled errors go to ASP.NET's
-    ''' default error handling.
+    ''' This is left empty, so unhandled errors go to ASP.NET's default error handling.
     ''' </summary>
     Sub Application_Error(ByVal sender As Object, ByVal e As EventArgs)
         ' fires when an error occurs
